@@ -1,0 +1,56 @@
+Public Class dlgPublish
+
+    Private mSite As dbSite = Nothing
+    Private mFeed As rssFeed = Nothing
+    Public WriteOnly Property FTPSite() As dbSite
+        Set(ByVal value As dbSite)
+            mSite = value
+        End Set
+    End Property
+    Public WriteOnly Property Feed() As rssFeed
+        Set(ByVal value As rssFeed)
+            mFeed = value
+            Me.Text = "Publish Feed (" & mFeed.Title & ")"
+        End Set
+    End Property
+    ''' <summary>
+    ''' The site list is read when the dialog is constructed and is not reloaded after Manage Sites.
+    ''' </summary>
+    Private mSites As dbSites = modPlaces.GetMySites
+    Private Sub dlgPublish_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim index As Integer = 0
+        Dim selectedRow As Integer = 0
+        For Each site As dbSite In mSites.Sites
+            Dim Row As New DataGridViewRow
+            Row.CreateCells(dgSites)
+
+            Row.Cells(0).Value = site.Name
+            Row.Cells(1).Value = site.RemoteName
+
+            dgSites.Rows.Add(Row)
+            ' FTPSite must be set before the form loads. If no name matches, the first row stays
+            ' selected.
+            If site.Name = mSite.Name Then
+                selectedRow = index
+            End If
+            index += 1
+        Next
+        If dgSites.Rows.Count > 0 Then
+            dgSites.Rows(selectedRow).Selected = True
+        End If
+        dgSites.Select()
+    End Sub
+
+    Private Sub dgSites_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgSites.RowEnter
+        ' Keeps the Selected label in step with the row the user moves to.
+        Label4.Text = dgSites.Rows(e.RowIndex).Cells(0).Value
+
+    End Sub
+
+    Private Sub butManage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butManage.Click
+        'show the manage sites dialog box
+        Dim dlg As New dlgManagePlaces
+        If dlg.ShowDialog Then
+        End If
+    End Sub
+End Class
