@@ -40,28 +40,24 @@ Public Class dbChecker
                         Return str
                     End If
                     Select Case xform.xActionType
-                        Case dbActionType.Ignore
+                        Case dbActionType.IgnoreOnce
+                            ' Leaves just this occurrence alone.
+                        Case dbActionType.IgnoreAll
                             'Add word to Ignore List
                             mIgnoreWords.Add(.Word.ToLower)
-                        Case dbActionType.CChange
+                        Case dbActionType.ChangeOnce
                             lst.Add(New dbCorrection(.Word, xform.xNewWord, .Pos))
-                        Case dbActionType.CChangeAll
+                        Case dbActionType.ChangeAll
                             word2ReplaceList.Add(New WordPair(.Word, xform.xNewWord))
                             mIgnoreWords.Add(.Word.ToLower)
                         ' The word is saved at once, so later occurrences pass Contains through
                         ' the user list.
-                        Case dbActionType.AddToMyDic
+                        Case dbActionType.AddToDictionary
                             'Add word to user dictionary
                             dbDict.UserDict.AddWord(.Word)
                     End Select
                 End If
             End With
-        Next
-
-        'Replace All Examples
-        For Each pr As WordPair In word2ReplaceList
-            ' String.Replace is case-sensitive and also matches inside longer words.
-            result = result.Replace(pr.Word, pr.ReplaceWith)
         Next
 
         'Replace All current Word from last to first
@@ -70,6 +66,12 @@ Public Class dbChecker
             'Change the only if it meets a specific position foe correction
             result = result.Remove(itm.index, itm.oldWord.Length)
             result = result.Insert(itm.index, itm.newWord)
+        Next
+
+        'Replace All Examples
+        For Each pr As WordPair In word2ReplaceList
+            ' String.Replace is case-sensitive and also matches inside longer words.
+            result = result.Replace(pr.Word, pr.ReplaceWith)
         Next
 
         MsgBox("Done!")

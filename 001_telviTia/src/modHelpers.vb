@@ -4,6 +4,7 @@ Public Module modHelpers
     ''' <summary>
     ''' Shows the message, followed by the stack trace unless ShowStack is False.
     ''' </summary>
+    <Runtime.CompilerServices.Extension()>
     Public Sub ShowError(ByVal ex As System.Exception, Optional ByVal ShowStack As Boolean = True)
 
         If ShowStack Then
@@ -21,6 +22,7 @@ Public Module modHelpers
     ''' <summary>
     ''' Same layout, with qFrom placed between the message and the stack trace.
     ''' </summary>
+    <Runtime.CompilerServices.Extension()>
     Public Sub ShowError(ByVal ex As System.Exception, ByVal qFrom As String, Optional ByVal showStack As Boolean = True)
 
         If showStack = True Then

@@ -88,7 +88,7 @@ Public Class dbSites
                 mSites.Add(mTemp)
             Next
         Catch ex As Exception
-            ShowError("LoadSites", ex)
+            ShowError(ex, "LoadSites")
         End Try
     End Sub
 
@@ -140,7 +140,7 @@ Public Class dbSites
             ' Filename is updated only after the save succeeds.
             mFilename = iFile
         Catch ex As Exception
-            ShowError("SaveSites", ex)
+            ShowError(ex, "SaveSites")
         End Try
     End Sub
 
@@ -159,7 +159,7 @@ Public Class dbSites
             mTemp.Name = siteName
             mSites.Add(mTemp)
         Catch ex As Exception
-            ShowError("NewSite", ex)
+            ShowError(ex, "NewSite")
         End Try
     End Sub
 

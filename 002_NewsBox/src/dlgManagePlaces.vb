@@ -39,7 +39,7 @@ Public Class dlgManagePlaces
                 lstPlaces.Items.Add(place.Name, place.Name, 0)
             Next
         Catch ex As Exception
-            ShowError("refreshSites", ex)
+            ShowError(ex, "refreshSites")
         End Try
     End Sub
 
@@ -88,7 +88,7 @@ Public Class dlgManagePlaces
     ''' selected site is therefore updated on every assignment, while hasChanged is left to
     ''' inputKeyPress.
     ''' </summary>
-    Private Sub formChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbDescription.TextChanged, tbPassword.TextChanged, tbPath.TextChanged, tbRemoteName.TextChanged, tbRemotePort.TextChanged, tbUser.TextChanged, tbFile.TextChanged, tbWebAddress.TextChanged
+    Private Sub formChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbDescription.TextChanged, tbPassword.TextChanged, tbPath.TextChanged, tbRemoteName.TextChanged, tbRemotePort.TextChanged, tbUser.TextChanged, tbFile.TextChanged, tbWebAddress.TextChanged, tbComments.TextChanged
         If CurrentRow() >= 0 Then
             Try
                 Dim s As dbSite = mySites.Sites(CurrentRow)
@@ -166,7 +166,7 @@ Public Class dlgManagePlaces
 
 
     Private Sub butSaveChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSaveChanges.Click
-        Dim path As String = AppPath() & "\sites.xml"
+        Dim path As String = App_Path() & "\sites.xml"
         ' This collapses a doubled separator when AppPath ends with a backslash. For example,
         ' "C:\App\" & "\sites.xml" becomes "C:\App\sites.xml".
         mySites.SaveThis(path.Replace("\\", "\"))
@@ -256,7 +256,7 @@ Public Class dlgManagePlaces
 
     Private Sub butTestConnection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butTestConnection.Click
         Try
-            Dim client As New FTPclient(tbRemoteName.Text)
+            Dim client As New FTPclient(tbRemoteName.Text, mySites.Sites(CurrentRow).RemotePort)
             Dim result As List(Of String)
 
             client.Username = tbUser.Text
@@ -280,7 +280,7 @@ Public Class dlgManagePlaces
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            Dim client As New FTPclient(tbRemoteName.Text)
+            Dim client As New FTPclient(tbRemoteName.Text, mySites.Sites(CurrentRow).RemotePort)
             Dim list As FTPdirectory
 
             client.Username = tbUser.Text
@@ -387,13 +387,13 @@ Public Class dlgManagePlaces
             Dim newfolder As String = browserPath & "/" & frm.TextBox1.Text
             newfolder = newfolder.Replace("//", "/")
             Try
-                Dim client As New FTPclient(tbRemoteName.Text)
+                Dim client As New FTPclient(tbRemoteName.Text, mySites.Sites(CurrentRow).RemotePort)
                 client.Username = tbUser.Text
                 client.Password = tbPassword.Text
                 client.FtpCreateDirectory(newfolder)
                 Call Button1_Click(sender, e)
             Catch ex As Exception
-                ShowError("Create FTP Directory", ex)
+                ShowError(ex, "Create FTP Directory")
             End Try
         End If
     End Sub

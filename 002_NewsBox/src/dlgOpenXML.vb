@@ -26,6 +26,7 @@ Public Class dlgOpenXML
 
     If dlgOpen.ShowDialog = Windows.Forms.DialogResult.OK Then
       mFilename = dlgOpen.FileName
+      currentSite = Nothing
       ' Choosing a file closes the dialog straight away.
       Me.DialogResult = Windows.Forms.DialogResult.OK
     End If

@@ -53,4 +53,24 @@ Public Class dlgPublish
         If dlg.ShowDialog Then
         End If
     End Sub
+
+    ''' <summary>
+    ''' Uploads the feed's file to the chosen site, as its FeedFile in its RemotePath, says how it
+    ''' went and closes.
+    ''' </summary>
+    Private Sub butPublish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPublish.Click
+        Try
+            Dim site As dbSite = mSites.Sites(dgSites.SelectedRows(0).Index)
+            Dim client As New Utilities.FTP.FTPclient(site.RemoteName, site.RemotePort)
+            client.Username = site.User
+            client.Password = site.Pass
+            client.Upload(mFeed.Filename, SiteFeedPath(site))
+            If checkAuto.Checked Then currentSite = site
+            MessageBox.Show("The feed has been published to " & site.Name & ".", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            MessageBox.Show("Publishing failed! " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.DialogResult = Windows.Forms.DialogResult.Abort
+        End Try
+    End Sub
 End Class

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -506,7 +522,6 @@ Partial Class frmMain
         Me.ChannelsToolStripMenuItem.Name = "ChannelsToolStripMenuItem"
         Me.ChannelsToolStripMenuItem.Size = New System.Drawing.Size(68, 20)
         Me.ChannelsToolStripMenuItem.Text = "&Channels"
-        Me.ChannelsToolStripMenuItem.Visible = False
         '
         'ToolStripMenuItem4
         '
@@ -1520,4 +1535,58 @@ Partial Class frmMain
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuNewFeed As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuOpenFeed As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSaveFeed As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuUndo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuRedo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuSelectAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuCheckSpelling As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuToolbar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuStatusBar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuTransferLog As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuNewItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuDuplicate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuDeleteItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSupport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents lbFeed As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents cbFeed As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents butNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents butDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents butSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents butCheckSpelling As System.Windows.Forms.ToolStripButton
+    Friend WithEvents butPublish As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripSaved As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents linkAllevex As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents dgItems As System.Windows.Forms.DataGridView
+    Friend WithEvents ItemEditor As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents dtPubDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lbPubDate As System.Windows.Forms.Label
+    Friend WithEvents tbLink As System.Windows.Forms.TextBox
+    Friend WithEvents lbLink As System.Windows.Forms.Label
+    Friend WithEvents tbDescription As System.Windows.Forms.TextBox
+    Friend WithEvents lbDescription As System.Windows.Forms.Label
 End Class

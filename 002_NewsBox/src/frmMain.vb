@@ -44,6 +44,18 @@ Partial Public Class frmMain
     Friend WithEvents coImage As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents coItems As System.Windows.Forms.DataGridViewTextBoxColumn
 
+    ''' <summary>
+    ''' The open feed, Nothing until one is made or opened.
+    ''' </summary>
+    Private feed As rssFeed = Nothing
+    Friend HasChanged As Boolean
+    ''' <summary>
+    ''' The text box that has the focus; the Edit menu acts on it.
+    ''' </summary>
+    Private editFocus As TextBox = Nothing
+    Private mSearchStr As String = ""
+    Private mSearchCasing As Boolean
+
     Public Property SearchCasing() As Boolean
         Get
             SearchCasing = mSearchCasing
@@ -74,14 +86,14 @@ Partial Public Class frmMain
         End Try
     End Function
 
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If MessageBox.Show("Are you sure?", Me.Text, MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Cancel Then
             ' Cancel keeps the window open. OK lets the close go ahead.
             e.Cancel = True
         End If
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim bEdit, bValidSite, bHasText, bHasSelection As Boolean
 
         Try
@@ -107,6 +119,8 @@ Partial Public Class frmMain
             menuSaveAs.Enabled = butSave.Enabled
 
             butPublish.Enabled = Not IsNothing(feed)
+            butAddChannel.Enabled = butPublish.Enabled
+            ToolStripMenuItem4.Enabled = butPublish.Enabled
             PublishToolStripMenuItem.Enabled = butPublish.Enabled
 
             ' HasChanged is tested first, so "Unsaved!" wins over both other states. Without
@@ -173,15 +187,15 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' An exception skips the rest of this refresh. The next tick runs the whole refresh
             ' again.
-            ShowError("T_EVENT", ex)
+            ShowError(ex, "T_EVENT")
         End Try
     End Sub
 
-    Private Sub linkAllevex_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub linkAllevex_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles linkAllevex.Click
         Process.Start("http://www.vendor-site.example")
     End Sub
 
-    Private Sub butCheckSpelling_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub butCheckSpelling_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCheckSpelling.Click, menuCheckSpelling.Click
         Dim oCheck As New telviTia.dbChecker, sNew As String
 
         ' The timer enables this button only while the focused text is non-empty. The feed is
@@ -211,15 +225,15 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub menuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuExit.Click
         Me.Close()
     End Sub
 
-    Private Sub menuSupport_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menuSupport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuSupport.Click
         Process.Start("http://www.vendor-site.example/support.php")
     End Sub
 
-    Private Sub menuToolbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuToolbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuToolbar.Click
         menuToolbar.Checked = Not menuToolbar.Checked
         ' Toolbar visibility follows the check mark, so the two always match.
         ToolStrip1.Visible = menuToolbar.Checked

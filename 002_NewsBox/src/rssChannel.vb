@@ -16,6 +16,7 @@ Public Structure rssChannel
         Title = iTitle : Author = iAuthor : Link = iLink
         Description = iDesc : PubDate = iPubDate
         GUID = iGUID
+        Items = New List(Of rssItem)
     End Sub
 
 End Structure

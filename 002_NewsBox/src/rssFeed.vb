@@ -131,6 +131,7 @@ Public Class rssFeed
             For Each node In parent.ChildNodes
                 If node.Name <> "channel" Then Throw New XmlException("RSS : Invalid File")
                 newRss = New rssChannel
+                newRss.Items = New List(Of rssItem)
                 t = 0
                 For Each newNode As Xml.XmlNode In node.ChildNodes
                     Dim thisTag As New rssTag(newNode)
@@ -160,7 +161,7 @@ Public Class rssFeed
             Next
 
         Catch ex As Exception
-            ShowError("rssFeed:Loader:" & nLevel, ex)
+            ShowError(ex, "rssFeed:Loader:" & nLevel)
         End Try
     End Sub
     Private Function ReadImage(ByVal node As Xml.XmlNode) As rssImage
@@ -224,10 +225,12 @@ Public Class rssFeed
             Next
 
             doc.AppendChild(node)
+            If filename = "" Then filename = mFilename
             doc.Save(filename)
+            mFilename = filename
 
         Catch ex As Exception
-            ShowError("Save Feed", ex)
+            ShowError(ex, "Save Feed")
         End Try
     End Sub
     Public Sub InjectGuid(ByVal doc As XmlDocument, ByVal parent As XmlNode, ByVal tag As rssTag)
@@ -242,7 +245,7 @@ Public Class rssFeed
                 If tag.Attributes.Count > 0 Then
                     newAttrib = doc.CreateAttribute("isPerma")
                     thisAttrib = tag.Attributes(0)
-                    newAttrib.Value = (thisAttrib.Value.ToLower = "true")
+                    newAttrib.Value = CStr(thisAttrib.Value.ToLower = "true").ToLower
                     node.Attributes.Append(newAttrib)
                 End If
             End If
