@@ -18,7 +18,7 @@ Public Class Harness
         Directory.CreateDirectory(Temp)
         modSetting.SetMySetting("ShowTipsOnStartup", False)
         modPlaces.currentSite = Nothing
-        File.Delete(App_Path() & "sites.xml")
+        File.Delete(Path.Combine(App_Path(), "sites.xml"))
         m = New frmMain
         m.Show()
         Pump()
@@ -27,7 +27,7 @@ Public Class Harness
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         m.Dispose()
         modSetting.SetMySetting("ShowTipsOnStartup", tips)
-        File.Delete(App_Path() & "sites.xml")
+        File.Delete(Path.Combine(App_Path(), "sites.xml"))
         Directory.Delete(Temp, True)
     End Sub
 
@@ -57,6 +57,13 @@ Public Class Harness
     ''' </summary>
     Public Shared Sub Key(ByVal c As Control, Optional ByVal k As Keys = Keys.A)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ''' <summary>
+    ''' Calls one of a form's own handlers.
+    ''' </summary>
+    Public Shared Sub Handle(ByVal target As Object, ByVal name As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {target, e})
     End Sub
 
     Public Shared Sub Click(ByVal c As Control)
@@ -136,7 +143,7 @@ Public Class Servers
         Dim sites As dbSites = GetMySites()
         Dim s As New dbSite With {.Name = name, .RemoteName = "127.0.0.1", .RemotePort = FtpPort, .User = "user", .Pass = pass, .RemotePath = "/pub", .FeedFile = feedFile, .WebLink = "http://127.0.0.1:" & WebPort & "/pub/" & feedFile}
         sites.Sites.Add(s)
-        sites.SaveThis(App_Path() & "sites.xml")
+        sites.SaveThis(Path.Combine(App_Path(), "sites.xml"))
         Directory.CreateDirectory(Path.Combine(Root, "pub"))
         Return s
     End Function

@@ -128,7 +128,7 @@ Public Class MainWindowTests
         m.butNewItem.PerformClick()
         Pump()
         m.HasChanged = False
-        m.dgItems_SelectionChanged(Nothing, EventArgs.Empty)
+        Handle(m, "dgItems_SelectionChanged", EventArgs.Empty)
         Assert.False(m.HasChanged)
         Key(m.tbDescription)
         Assert.True(m.HasChanged)

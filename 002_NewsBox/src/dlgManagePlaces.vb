@@ -341,7 +341,7 @@ Public Class dlgManagePlaces
 
     End Sub
 
-    Private Sub lbBrowsePath_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub lbBrowsePath_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lbBrowsePath.KeyDown
         If e.KeyCode = Keys.Enter Then
             browserPath = lbBrowsePath.Text
             Call Button1_Click(sender, e)

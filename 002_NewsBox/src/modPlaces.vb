@@ -52,9 +52,9 @@ Public Module modPlaces
                 Dim siteName As String = location.Substring(7)
                 site = GetMySites().Sites.Find(Function(s) s.Name = siteName)
                 If IsNothing(site) Then Throw New ArgumentException("There is no site named """ & siteName & """.")
-                localFile = App_Path() & site.FeedFile
+                localFile = IO.Path.Combine(App_Path(), site.FeedFile)
             Else
-                localFile = App_Path() & IO.Path.GetFileName(New Uri(location).LocalPath)
+                localFile = IO.Path.Combine(App_Path(), IO.Path.GetFileName(New Uri(location).LocalPath))
             End If
             If updateType = dbUpdateType.DownloadAndOverwrite OrElse _
                (updateType = dbUpdateType.DownloadIfMissing AndAlso Not IO.File.Exists(localFile)) Then
