@@ -60,6 +60,27 @@ Public Class SitesTests
     End Sub
 
     <Fact>
+    Public Sub TestConnectionTellsGoodFromWrongCredentials()
+        srv.SaveSite("Local")
+        Dim said As New List(Of String)
+        Manage(Sub(d)
+                   d.lstPlaces.Items(0).Selected = True
+                   Handle(d, "Timer1_Tick", EventArgs.Empty)
+                   d.butTestConnection.PerformClick()
+               End Sub, Sub(f)
+                            Ok(said)(f)
+                            Dim d As dlgManagePlaces = Application.OpenForms.OfType(Of dlgManagePlaces).Single
+                            d.tbPassword.Text = "wrong"
+                            d.butTestConnection.PerformClick()
+                        End Sub, Sub(f)
+                                     Ok(said)(f)
+                                     Application.OpenForms.OfType(Of dlgManagePlaces).Single.Close()
+                                 End Sub)
+        Assert.Equal("Test Connection: Success!", said(0))
+        Assert.StartsWith("Test Connection: Failed! ", said(1))
+    End Sub
+
+    <Fact>
     Public Sub TheClientListsMakesFoldersAndMovesFiles()
         Dim c As New FTPclient("127.0.0.1", srv.FtpPort) With {.Username = "user", .Password = "pass"}
         File.WriteAllText(Path.Combine(Temp, "up.xml"), "<rss/>")

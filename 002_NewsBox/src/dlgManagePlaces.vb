@@ -49,9 +49,11 @@ Public Class dlgManagePlaces
     End Sub
 
     Private Sub LoadForm(ByVal index As Integer)
+        ' ClearForm's blank boxes reach the selected site through formChanged, so its values are
+        ' taken first and written back by the boxes below.
+        Dim s As dbSite = CType(mySites.Sites(index).Clone, dbSite)
         ClearForm()
 
-        Dim s As dbSite = mySites.Sites(index)
         tbRemoteName.Text = s.RemoteName
         tbRemotePort.Text = s.RemotePort
         tbDescription.Text = s.Description
