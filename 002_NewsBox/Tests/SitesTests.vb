@@ -81,6 +81,44 @@ Public Class SitesTests
     End Sub
 
     <Fact>
+    Public Sub BrowseListsOpensMakesFoldersAndUsesAPathOrFile()
+        srv.SaveSite("Local")
+        Directory.CreateDirectory(Path.Combine(srv.Root, "pub", "old"))
+        File.WriteAllText(Path.Combine(srv.Root, "pub", "old", "news.xml"), "<rss/>")
+        Dim seen As New List(Of String)
+        Dim names = Function(d As dlgManagePlaces) String.Join(",", d.tbBrowser.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).OrderBy(Function(n) n))
+        Manage(Sub(d)
+                   d.lstPlaces.Items(0).Selected = True
+                   Handle(d, "Timer1_Tick", EventArgs.Empty)
+                   d.tbFileBrowse.PerformClick()
+                   seen.Add(d.lbBrowsePath.Text & ":" & names(d))
+                   d.butCreateFolder.PerformClick()
+               End Sub,
+               Sub(f)
+                   Find(f, "TextBox1").Text = "new"
+                   Press(f, "butOK")
+               End Sub,
+               Sub(f)
+                   Dim d As dlgManagePlaces = CType(f, dlgManagePlaces)
+                   seen.Add(names(d))
+                   Dim old As TreeNode = d.tbBrowser.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "old")
+                   Handle(d, "tbBrowser_NodeMouseDoubleClick", New TreeNodeMouseClickEventArgs(old, MouseButtons.Left, 2, 0, 0))
+                   seen.Add(d.lbBrowsePath.Text & ":" & names(d))
+                   d.tbBrowser.SelectedNode = d.tbBrowser.Nodes(0)
+                   Handle(d, "Timer1_Tick", EventArgs.Empty)
+                   d.butUseFile.PerformClick()
+                   seen.Add(d.tbPath.Text & "|" & d.tbFile.Text)
+                   d.TabControl1.SelectTab(2)
+                   d.butFolderUp.PerformClick()
+                   d.butUseThisPath.PerformClick()
+                   seen.Add(d.tbPath.Text)
+                   d.Close()
+               End Sub)
+        Assert.Equal({"/pub:old", "new,old", "/pub/old:news.xml", "/pub/old|news.xml", "/pub"}, seen)
+        Assert.True(Directory.Exists(Path.Combine(srv.Root, "pub", "new")))
+    End Sub
+
+    <Fact>
     Public Sub TheClientListsMakesFoldersAndMovesFiles()
         Dim c As New FTPclient("127.0.0.1", srv.FtpPort) With {.Username = "user", .Password = "pass"}
         File.WriteAllText(Path.Combine(Temp, "up.xml"), "<rss/>")
