@@ -61,10 +61,7 @@ Public Class dlgPublish
     Private Sub butPublish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPublish.Click
         Try
             Dim site As dbSite = mSites.Sites(dgSites.SelectedRows(0).Index)
-            Dim client As New Utilities.FTP.FTPclient(site.RemoteName, site.RemotePort)
-            client.Username = site.User
-            client.Password = site.Pass
-            client.Upload(mFeed.Filename, SiteFeedPath(site))
+            SiteClient(site).Upload(mFeed.Filename, SiteFeedPath(site))
             If checkAuto.Checked Then currentSite = site
             MessageBox.Show("The feed has been published to " & site.Name & ".", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.DialogResult = Windows.Forms.DialogResult.OK

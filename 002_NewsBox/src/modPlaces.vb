@@ -38,6 +38,16 @@ Public Module modPlaces
     End Function
 
     ''' <summary>
+    ''' An FTP client for a site's server, logged in as the site's user.
+    ''' </summary>
+    Public Function SiteClient(ByVal site As dbSite) As Utilities.FTP.FTPclient
+        Dim client As New Utilities.FTP.FTPclient(site.RemoteName, site.RemotePort)
+        client.Username = site.User
+        client.Password = site.Pass
+        Return client
+    End Function
+
+    ''' <summary>
     ''' Returns the path of a local copy of the feed at location (a web address, or "site://name"
     ''' for one of My Sites), kept beside the program, or "" when none could be had. The update
     ''' type says whether an existing copy is used or fetched again; a local copy that is asked
@@ -63,10 +73,7 @@ Public Module modPlaces
                         IO.File.WriteAllBytes(localFile, w.DownloadData(location))
                     End Using
                 Else
-                    Dim client As New Utilities.FTP.FTPclient(site.RemoteName, site.RemotePort)
-                    client.Username = site.User
-                    client.Password = site.Pass
-                    client.Download(SiteFeedPath(site), localFile)
+                    SiteClient(site).Download(SiteFeedPath(site), localFile)
                 End If
             End If
             currentSite = site
