@@ -7,7 +7,7 @@ Public Class MainWindowTests
     Public Sub NewFeedHasOneChannelAndAnArticleCanBeAdded()
         NewFeed("Daily News")
         Assert.Equal({"Daily News"}, m.cbFeed.Items.Cast(Of String))
-        Assert.Equal("Saved.", m.ToolStripSaved.Text)
+        m.HasChanged = False
         m.menuNewItem.PerformClick()
         Pump()
         Assert.Equal(1, m.dgItems.RowCount)
@@ -55,8 +55,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AFileOpensWithItsChannelsArticlesAndUnhandledTags()
         Dim file As String = Path.Combine(Temp, "two.xml")
-        IO.File.WriteAllText(file, "<?xml version=""1.0""?><rss version=""2.0""><channel><title>One</title>" &
-            "<item><title>A</title><description>da</description><guid isPerma=""true"">g</guid><pubDate>Tue, 05 Mar 2024 10:20:30 GMT</pubDate><comments>c1</comments></item>" &
+        IO.File.WriteAllText(file, "<?xml version=""1.0""?><rss version=""2.0""><channel><title>One</title><language>en</language>" &
+            "<item><title>A</title><description>da</description><category domain=""http://d.example"">News</category><guid isPermaLink=""false"">g</guid><pubDate>Tue, 05 Mar 2024 10:20:30 GMT</pubDate><comments>c1</comments></item>" &
             "<item><title>B</title><pubDate>Wed, 06 Mar 2024 10:20:30 GMT</pubDate></item></channel>" &
             "<channel><title>Two</title></channel></rss>")
         Answer(Sub(f) Press(f, "butBrowse"), Choose(file))
@@ -65,7 +65,7 @@ Public Class MainWindowTests
         Assert.Equal({"One", "Two"}, m.cbFeed.Items.Cast(Of String))
         Assert.Equal(2, m.dgItems.RowCount)
         Assert.Equal("A", m.tbTitle.Text)
-        Assert.True(m.checkPerma.Checked)
+        Assert.Equal({"News", "http://d.example"}, {m.tbCategory.Text, m.tbDomain.Text})
         Assert.Equal({"comments = c1"}, m.lbUnhandled.Items.Cast(Of String))
         m.dgItems.Rows(1).Selected = True
         Pump(100)
@@ -78,7 +78,17 @@ Public Class MainWindowTests
         Assert.Equal(0, m.dgItems.RowCount)
         m.menuNewItem.PerformClick()
         m.butSave.PerformClick()
-        Assert.Single(New rssFeed(file).Channels(1).Items)
+        Dim back As New rssFeed(file)
+        Assert.Single(back.Channels(1).Items)
+
+        ' What Open read and nothing edited is written back as it was.
+        Dim a As rssItem = back.Channels(0).Items(0)
+        Assert.Equal({"News", "http://d.example"}, {a.Category, a.CategoryDomain})
+        Assert.Equal({"comments", "c1"}, {a.UnhandledTags.Single.Name, a.UnhandledTags.Single.InnerValue})
+        Assert.Equal({"language", "en"}, {back.Channels(0).UnhandledTags.Single.Name, back.Channels(0).UnhandledTags.Single.InnerValue})
+        Dim x As New Xml.XmlDocument
+        x.Load(file)
+        Assert.Equal("false", x.SelectSingleNode("//item/guid/@isPermaLink").Value)
     End Sub
 
     <Fact>
@@ -123,8 +133,10 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub LoadingAnArticleLeavesTheFeedSavedWhileKeystrokesAndNowMarkIt()
+    Public Sub EveryChangeButLoadingAnArticleMarksTheFeedUnsaved()
         NewFeed()
+        ' A new feed has no file yet.
+        Assert.True(m.HasChanged)
         m.butNewItem.PerformClick()
         Pump()
         m.HasChanged = False
@@ -136,6 +148,20 @@ Public Class MainWindowTests
         m.butNow.PerformClick()
         Assert.True(m.HasChanged)
         Assert.InRange(Feed().Channels(0).Items(0).PubDate, Now.AddMinutes(-1), Now)
+        m.HasChanged = False
+        m.dtPubDate.Value = New Date(2024, 1, 2)
+        Assert.True(m.HasChanged)
+        m.HasChanged = False
+        Focus(m.tbDescription)
+        m.BoldTextToolStripMenuItem.PerformClick()
+        Assert.True(m.HasChanged)
+        m.HasChanged = False
+        Answer(Sub(f)
+                   Find(f, "TextBox1").Text = "Sport"
+                   Press(f, "butOK")
+               End Sub)
+        m.butAddChannel.PerformClick()
+        Assert.True(m.HasChanged)
     End Sub
 
     <Fact>

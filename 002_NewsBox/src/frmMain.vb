@@ -50,6 +50,10 @@ Partial Public Class frmMain
     Private feed As rssFeed = Nothing
     Friend HasChanged As Boolean
     ''' <summary>
+    ''' True while ShowItem fills the editor, so that loading an article does not mark the feed unsaved.
+    ''' </summary>
+    Private showingItem As Boolean
+    ''' <summary>
     ''' The text box that has the focus; the Edit menu acts on it.
     ''' </summary>
     Private editFocus As TextBox = Nothing

@@ -215,6 +215,7 @@ Public Class rssFeed
                     InjectTag(doc, rNode, "link", r.Link)
                     InjectGuid(doc, rNode, r.GUID)
                     InjectTag(doc, rNode, "pubDate", r.PubDate.ToString("r"))
+                    InjectElements(doc, rNode, r.UnhandledTags)
 
                     ' wind in the items
                     For Each i As rssItem In r.Items
@@ -243,7 +244,7 @@ Public Class rssFeed
             node.InnerText = tag.InnerValue
             If Not IsNothing(tag.Attributes) Then
                 If tag.Attributes.Count > 0 Then
-                    newAttrib = doc.CreateAttribute("isPerma")
+                    newAttrib = doc.CreateAttribute("isPermaLink")
                     thisAttrib = tag.Attributes(0)
                     newAttrib.Value = CStr(thisAttrib.Value.ToLower = "true").ToLower
                     node.Attributes.Append(newAttrib)
@@ -266,6 +267,12 @@ Public Class rssFeed
         InjectTag(doc, node, "link", item.Link)
         InjectGuid(doc, node, item.GUID)
         InjectTag(doc, node, "pubDate", item.PubDate.ToString("r"))
+        If item.Category <> "" Then
+            Dim category As New rssTag With {.Name = "category", .InnerValue = item.Category, .Attributes = New List(Of rssAttribute)}
+            If item.CategoryDomain <> "" Then category.Attributes.Add(New rssAttribute("domain", item.CategoryDomain))
+            InjectElement(doc, node, category)
+        End If
+        InjectElements(doc, node, item.UnhandledTags)
 
         ' bind the node
         parent.AppendChild(node)
@@ -294,6 +301,16 @@ Public Class rssFeed
 
         parent.AppendChild(node)
 
+    End Sub
+
+    ''' <summary>
+    ''' Writes back the tags the loader kept without handling them, if there are any.
+    ''' </summary>
+    Private Sub InjectElements(ByVal doc As XmlDocument, ByVal parent As XmlNode, ByVal tags As List(Of rssTag))
+        If IsNothing(tags) Then Exit Sub
+        For Each tag As rssTag In tags
+            InjectElement(doc, parent, tag)
+        Next
     End Sub
 
     Public Sub InjectAttribute(ByVal doc As XmlDocument, _
