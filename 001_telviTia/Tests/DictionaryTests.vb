@@ -14,8 +14,8 @@ Public Class DictionaryTests
     End Sub
 
     <Fact>
-    Public Sub WordsEndAtSpacesAndCarriageReturnsWithTheirPlaces()
-        Dim words = New dbChecker().StringToDictionary("(Hello), big" & vbCr & "world. end")
+    Public Sub WordsEndAtSpacesAndLineEndsWithTheirPlaces()
+        Dim words = New dbChecker().StringToDictionary("(Hello), big" & vbCr & "world." & vbLf & "end")
         Assert.Equal({"Hello", "big", "world", "end"}, words.Select(Function(w) w.Word))
         Assert.Equal({1, 9, 13, 20}, words.Select(Function(w) w.Pos))
         Assert.Empty(New dbChecker().StringToDictionary(""))

@@ -102,7 +102,7 @@ Public Class dbChecker
                     End If
                 Else
                     ' For example, "don't go" yields "dont" at 0 and "go" at 6.
-                    If (str(ix) = " " Or str(ix) = vbCr) And lStarted Then
+                    If (str(ix) = " " Or str(ix) = vbCr Or str(ix) = vbLf) And lStarted Then
                         xTmp = New DocWord(xword, mStart)
                         xlist.Add(xTmp)
                         lStarted = False

@@ -92,16 +92,16 @@ Public Class EditingTests
     End Sub
 
     <Fact>
-    Public Sub TextFromFileInsertsTheChosenPart()
+    Public Sub TextFromFileInsertsTheChosenPartWithItsLineBreak()
         Dim file As String = Path.Combine(Temp, "note.txt")
-        IO.File.WriteAllText(file, "one two three", Text.Encoding.Unicode)
+        IO.File.WriteAllText(file, "one two" & vbLf & "three {x}")
         SelectText(0, 0)
         Answer(Choose(file), Sub(f)
-                                 CType(Find(f, "tbSelect"), RichTextBox).Select(4, 3)
+                                 CType(Find(f, "tbSelect"), RichTextBox).Select(4, 13)
                                  Press(f, "butOK")
                              End Sub)
         m.TextFromFileToolStripMenuItem.PerformClick()
-        Assert.StartsWith("twoHello", m.tbDescription.Text)
+        Assert.StartsWith("two" & vbLf & "three {x}Hello", m.tbDescription.Text)
     End Sub
 
     <Fact>

@@ -110,12 +110,15 @@ Public Class SitesTests
                    seen.Add(d.tbPath.Text & "|" & d.tbFile.Text)
                    d.TabControl1.SelectTab(2)
                    d.butFolderUp.PerformClick()
+                   d.butFolderUp.PerformClick()
                    d.butUseThisPath.PerformClick()
                    seen.Add(d.tbPath.Text)
                    d.Close()
-               End Sub)
-        Assert.Equal({"/pub:old", "new,old", "/pub/old:news.xml", "/pub/old|news.xml", "/pub"}, seen)
+               End Sub, Sub(f) Press(f, "Yes"))
+        Assert.Equal({"/pub:old", "new,old", "/pub/old:news.xml", "/pub/old|news.xml", "/"}, seen)
         Assert.True(Directory.Exists(Path.Combine(srv.Root, "pub", "new")))
+        ' The path and file chosen here reach sites.xml when Close saves.
+        Assert.Equal({"/", "news.xml"}, {GetMySites().Sites(0).RemotePath, GetMySites().Sites(0).FeedFile})
     End Sub
 
     <Fact>

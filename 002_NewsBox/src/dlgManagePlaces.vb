@@ -311,6 +311,7 @@ Public Class dlgManagePlaces
 
     Private Sub butUseThisPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butUseThisPath.Click
         tbPath.Text = lbBrowsePath.Text
+        hasChanged = True
         Me.TabControl1.SelectTab(0)
         tbPath.Select()
     End Sub
@@ -417,6 +418,7 @@ Public Class dlgManagePlaces
     Private Sub butUseFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butUseFile.Click
         tbPath.Text = browserPath
         tbFile.Text = tbBrowser.SelectedNode.Text
+        hasChanged = True
         Me.TabControl1.SelectTab(0)
         tbFile.Select()
     End Sub
