@@ -2,7 +2,10 @@ Imports System.IO
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Public Class CheckerTests
+''' <summary>
+''' Each test starts and ends with no user words (myWords.xml beside the library).
+''' </summary>
+Public MustInherit Class NoUserWords
     Implements IDisposable
 
     Private ReadOnly myWords As String = App_Path() + "myWords.xml"
@@ -14,6 +17,10 @@ Public Class CheckerTests
     Public Sub Dispose() Implements IDisposable.Dispose
         File.Delete(myWords)
     End Sub
+End Class
+
+Public Class CheckerTests
+    Inherits NoUserWords
 
     ''' <summary>
     ''' Answers each dlgCorrect with the button, closes the closing message box, and returns the

@@ -1,17 +1,5 @@
-Imports System.IO
-
 Public Class DictionaryTests
-    Implements IDisposable
-
-    Private ReadOnly myWords As String = App_Path() + "myWords.xml"
-
-    Public Sub New()
-        File.Delete(myWords)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        File.Delete(myWords)
-    End Sub
+    Inherits NoUserWords
 
     <Fact>
     Public Sub WordsEndAtSpacesAndLineEndsWithTheirPlaces()
