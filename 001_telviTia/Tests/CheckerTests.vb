@@ -47,6 +47,8 @@ Public Class CheckerTests
     <InlineData("butIgnoreAll", "xqz and xqz", "xqz and xqz", 1)>
     <InlineData("butChange", "my colou is red", "my colour is red", 1)>
     <InlineData("butChangeAll", "colou, then colou.", "colour, then colour.", 1)>
+    <InlineData("butChange", "my co.lou is red", "my colour is red", 1)>
+    <InlineData("butChangeAll", "colou or colour", "colour or colour", 1)>
     Public Sub EachChoiceGivesItsText(ByVal button As String, ByVal text As String, ByVal expected As String, ByVal shown As Integer)
         Dim result As String = Nothing
         Dim offered = Check(text, result, Enumerable.Repeat(button, shown).ToArray)

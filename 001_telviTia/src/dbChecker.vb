@@ -33,6 +33,7 @@ Public Class dbChecker
                     xform = New dlgCorrect
                     xform.Notify(xDocWord, dbDict)
                     Dim res As DialogResult = xform.ShowDialog
+                    xform.Dispose()
                     If res = Windows.Forms.DialogResult.Cancel Then
                         MsgBox("Canceled!")
                         ' Cancel discards all choices made so far and returns the input unchanged,
@@ -46,7 +47,7 @@ Public Class dbChecker
                             'Add word to Ignore List
                             mIgnoreWords.Add(.Word.ToLower)
                         Case dbActionType.ChangeOnce
-                            lst.Add(New dbCorrection(.Word, xform.xNewWord, .Pos))
+                            lst.Add(New dbCorrection(str.Substring(.Pos, .Length), xform.xNewWord, .Pos))
                         Case dbActionType.ChangeAll
                             word2ReplaceList.Add(New WordPair(.Word, xform.xNewWord))
                             mIgnoreWords.Add(.Word.ToLower)
@@ -70,8 +71,8 @@ Public Class dbChecker
 
         'Replace All Examples
         For Each pr As WordPair In word2ReplaceList
-            ' String.Replace is case-sensitive and also matches inside longer words.
-            result = result.Replace(pr.Word, pr.ReplaceWith)
+            ' Case-sensitive, and whole words only, so "colou" leaves "colour" alone.
+            result = Regex.Replace(result, "(?<!\w)" & Regex.Escape(pr.Word) & "(?!\w)", Function(m) pr.ReplaceWith)
         Next
 
         MsgBox("Done!")
@@ -79,12 +80,12 @@ Public Class dbChecker
     End Function
 
     ''' <summary>
-    ''' Only a space or carriage return ends a word. Other non-letters are dropped and the word
+    ''' Only a space or a line end ends a word. Other non-letters are dropped and the word
     ''' continues after them.
     ''' </summary>
     Public Function StringToDictionary(istr As String) As List(Of DocWord)
         Dim xlist As New List(Of DocWord)
-        Dim mStart, ix As Integer
+        Dim mStart, mEnd, ix As Integer
         Dim xword, str As String
         Dim lStarted As Boolean
         Dim xTmp As DocWord
@@ -100,10 +101,11 @@ Public Class dbChecker
                     Else
                         xword = xword + str(ix)
                     End If
+                    mEnd = ix + 1
                 Else
-                    ' For example, "don't go" yields "dont" at 0 and "go" at 6.
+                    ' For example, "e.g. go" yields "eg" at 0, 3 long, and "go" at 5.
                     If (str(ix) = " " Or str(ix) = vbCr Or str(ix) = vbLf) And lStarted Then
-                        xTmp = New DocWord(xword, mStart)
+                        xTmp = New DocWord(xword, mStart) With {.Length = mEnd - mStart}
                         xlist.Add(xTmp)
                         lStarted = False
                         xword = ""
@@ -112,7 +114,7 @@ Public Class dbChecker
             Next
             ' Adds a word that runs to the end of the text with no trailing separator.
             If lStarted Then
-                xlist.Add(New DocWord(xword, mStart))
+                xlist.Add(New DocWord(xword, mStart) With {.Length = mEnd - mStart})
             End If
         Catch ex As Exception
             ex.ShowError("StringToDictionary()", True)

@@ -126,7 +126,7 @@ Partial Class dlgCorrect
         Me.butChangeAll.Name = "butChangeAll"
         Me.butChangeAll.Size = New System.Drawing.Size(102, 24)
         Me.butChangeAll.TabIndex = 6
-        Me.butChangeAll.Text = "&C&hange All"
+        Me.butChangeAll.Text = "C&hange All"
         Me.butChangeAll.UseVisualStyleBackColor = True
         '
         'butChange

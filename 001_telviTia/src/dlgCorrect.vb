@@ -55,9 +55,8 @@ Public Class dlgCorrect
                 myActionType = dbActionType.IgnoreAll
             Case "butAddToDictionary"
                 myActionType = dbActionType.AddToDictionary
-                ' The dictionary entry is taken from the replacement box, which may differ from
-                ' the flagged word.
-                myNewWord = tbReplace.Text
+                ' The flagged word itself is what the dictionary takes.
+                myNewWord = myWord.Word
             Case "butChange"
                 myActionType = dbActionType.ChangeOnce
                 myNewWord = tbReplace.Text
@@ -83,5 +82,6 @@ Public Class dlgCorrect
         Dim myForm As New dlgOptions
         myForm.Dictionary = New dbUserDictionary
         myForm.ShowDialog()
+        myForm.Dispose()
     End Sub
 End Class
