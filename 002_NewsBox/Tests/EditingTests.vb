@@ -26,6 +26,12 @@ Public Class EditingTests
         m.menuDelete.PerformClick()
         Assert.Equal("World, hello world", m.tbDescription.Text)
         Assert.Equal("World, hello world", Feed().Channels(0).Items(0).Description)
+        ' The category box takes the Edit menu too.
+        m.ItemEditor.SelectedIndex = 2
+        m.tbCategory.Text = "News"
+        Focus(m.tbCategory)
+        m.menuSelectAll.PerformClick()
+        Assert.Equal(4, m.tbCategory.SelectionLength)
     End Sub
 
     <Fact>

@@ -5,7 +5,16 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub NewFeedHasOneChannelAndAnArticleCanBeAdded()
-        NewFeed("Daily News")
+        Dim shown As String = Nothing
+        Answer(Sub(f)
+                   Find(f, "tbTitle").Text = "Daily News"
+                   CType(Find(f, "dtPubDate"), DateTimePicker).Value = New Date(2024, 3, 5, 15, 20, 30)
+                   shown = Find(f, "dtPubDate").Text
+                   Press(f, "butOK")
+               End Sub)
+        m.menuNewFeed.PerformClick()
+        Pump()
+        Assert.EndsWith("15:20:30", shown)
         Assert.Equal({"Daily News"}, m.cbFeed.Items.Cast(Of String))
         m.HasChanged = False
         m.menuNewItem.PerformClick()
@@ -27,7 +36,8 @@ Public Class MainWindowTests
         m.tbAuthor.Text = "Bob"
         m.tbCategory.Text = "News"
         m.tbGUID.Text = "id-1"
-        m.dtPubDate.Value = New Date(2024, 3, 5, 10, 20, 30)
+        m.dtPubDate.Value = New Date(2024, 3, 5, 15, 20, 30)
+        Assert.EndsWith("15:20:30", m.dtPubDate.Text)
         Click(m.checkPerma)
         Key(m.tbTitle)
         Dim file As String = Path.Combine(Temp, "news.xml")
@@ -41,7 +51,7 @@ Public Class MainWindowTests
         Dim i As rssItem = back.Channels(0).Items(0)
         Assert.Equal({"First", "Body <b>text</b>", "http://example.org/1", "Bob", "id-1"}, {i.Title, i.Description, i.Link, i.Author, i.GUID.InnerValue})
         Assert.Equal("true", i.GUID.Attributes(0).Value)
-        Assert.Equal(New Date(2024, 3, 5, 10, 20, 30), i.PubDate)
+        Assert.Equal(New Date(2024, 3, 5, 15, 20, 30), i.PubDate)
         Assert.Equal("Daily News", back.Channels(0).Title)
 
         ' Save goes on to the same file without asking.
@@ -55,9 +65,10 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AFileOpensWithItsChannelsArticlesAndUnhandledTags()
         Dim file As String = Path.Combine(Temp, "two.xml")
-        IO.File.WriteAllText(file, "<?xml version=""1.0""?><rss version=""2.0""><channel><title>One</title><language>en</language>" &
+        IO.File.WriteAllText(file, "<?xml version=""1.0""?><!-- news --><rss version=""2.0""><channel><title>One</title><language>en</language>" &
+            "<image><url>http://i.example/a.png</url><title>Logo</title><width>88</width></image>" &
             "<item><title>A</title><description>da</description><category domain=""http://d.example"">News</category><guid isPermaLink=""false"">g</guid><pubDate>Tue, 05 Mar 2024 10:20:30 GMT</pubDate><comments>c1</comments></item>" &
-            "<item><title>B</title><pubDate>Wed, 06 Mar 2024 10:20:30 GMT</pubDate></item></channel>" &
+            "<item><title>B</title><comments>c2</comments></item></channel>" &
             "<channel><title>Two</title></channel></rss>")
         Answer(Sub(f) Press(f, "butBrowse"), Choose(file))
         m.menuOpenFeed.PerformClick()
@@ -70,12 +81,21 @@ Public Class MainWindowTests
         m.dgItems.Rows(1).Selected = True
         Pump(100)
         Assert.Equal("B", m.tbTitle.Text)
+        Assert.Equal({"comments = c2"}, m.lbUnhandled.Items.Cast(Of String))
         Assert.False(m.HasChanged)
+        m.tbGUID.Text = "gb"
 
         ' A channel with no articles shows, takes a new one and saves.
         m.cbFeed.SelectedIndex = 1
         Pump()
         Assert.Equal(0, m.dgItems.RowCount)
+        Dim title As String = Nothing
+        Answer(Sub(f)
+                   title = Find(f, "tbTitle").Text
+                   f.Close()
+               End Sub)
+        m.butProperties.PerformClick()
+        Assert.Equal("Two", title)
         m.menuNewItem.PerformClick()
         m.butSave.PerformClick()
         Dim back As New rssFeed(file)
@@ -86,9 +106,28 @@ Public Class MainWindowTests
         Assert.Equal({"News", "http://d.example"}, {a.Category, a.CategoryDomain})
         Assert.Equal({"comments", "c1"}, {a.UnhandledTags.Single.Name, a.UnhandledTags.Single.InnerValue})
         Assert.Equal({"language", "en"}, {back.Channels(0).UnhandledTags.Single.Name, back.Channels(0).UnhandledTags.Single.InnerValue})
+        Assert.Equal({"http://i.example/a.png", "Logo", "88"}, {back.Channels(0).Image.URL, back.Channels(0).Image.Title, CStr(back.Channels(0).Image.Width)})
+        Assert.Equal("gb", back.Channels(0).Items(1).GUID.InnerValue)
         Dim x As New Xml.XmlDocument
         x.Load(file)
         Assert.Equal("false", x.SelectSingleNode("//item/guid/@isPermaLink").Value)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingFileOffersANewFeedAndCancelLoadsNothing()
+        Dim missing As String = Path.Combine(Temp, "none.xml")
+        Answer(Ok(), Sub(f)
+                         Find(f, "tbTitle").Text = "Fresh"
+                         Press(f, "butOK")
+                     End Sub, Ok())
+        Dim made As New rssFeed(missing)
+        Assert.Equal({"Fresh"}, made.Channels.Select(Function(c) c.Title))
+        Assert.Equal(missing, made.Filename)
+        ' Cancel on the offer, or on the new feed, loads nothing.
+        Answer(Sub(f) Press(f, "Cancel"))
+        Assert.Empty(New rssFeed(missing).Channels)
+        Answer(Ok(), Sub(f) Press(f, "butCancel"))
+        Assert.Empty(New rssFeed(missing).Channels)
     End Sub
 
     <Fact>

@@ -29,7 +29,7 @@ Public Class SitesTests
         Manage(Sub(d)
                    d.butNew.PerformClick()
                    d.butNew.PerformClick()
-                   d.lstPlaces.Items(0).Selected = True
+                   d.lstPlaces.Items(1).Selected = True
                    Handle(d, "Timer1_Tick", EventArgs.Empty)
                    Type(d.tbRemoteName, "127.0.0.1")
                    Type(d.tbRemotePort, CStr(srv.FtpPort))
@@ -39,8 +39,8 @@ Public Class SitesTests
                    Type(d.tbFile, "feed.xml")
                    Type(d.tbWebAddress, "http://127.0.0.1/feed.xml")
                    Type(d.tbComments, "mine")
-                   d.lstPlaces.Items(0).Selected = False
-                   d.lstPlaces.Items(1).Selected = True
+                   d.lstPlaces.Items(1).Selected = False
+                   d.lstPlaces.Items(0).Selected = True
                    d.butDelete.PerformClick()
                    d.butClose.PerformClick()
                End Sub, Ok(), Sub(f) Press(f, "Yes"))
@@ -57,6 +57,12 @@ Public Class SitesTests
                    d.butClose.PerformClick()
                End Sub)
         Assert.Equal("Home", GetMySites().Sites(0).Name)
+        ' A new site is a change that Close offers to save.
+        Manage(Sub(d)
+                   d.butNew.PerformClick()
+                   d.butClose.PerformClick()
+               End Sub, Sub(f) Press(f, "Yes"))
+        Assert.Equal(2, GetMySites().Sites.Count)
     End Sub
 
     <Fact>
@@ -113,9 +119,13 @@ Public Class SitesTests
                    d.butFolderUp.PerformClick()
                    d.butUseThisPath.PerformClick()
                    seen.Add(d.tbPath.Text)
+                   ' A typed path with no slash has no folder above it.
+                   d.TabControl1.SelectTab(2)
+                   d.lbBrowsePath.Text = "old"
+                   d.butFolderUp.PerformClick()
                    d.Close()
-               End Sub, Sub(f) Press(f, "Yes"))
-        Assert.Equal({"/pub:old", "new,old", "/pub/old:news.xml", "/pub/old|news.xml", "/"}, seen)
+               End Sub, Ok(seen), Sub(f) Press(f, "Yes"))
+        Assert.Equal({"/pub:old", "new,old", "/pub/old:news.xml", "/pub/old|news.xml", "/", ": Cant go any higher!"}, seen)
         Assert.True(Directory.Exists(Path.Combine(srv.Root, "pub", "new")))
         ' The path and file chosen here reach sites.xml when Close saves.
         Assert.Equal({"/", "news.xml"}, {GetMySites().Sites(0).RemotePath, GetMySites().Sites(0).FeedFile})

@@ -146,7 +146,7 @@ Partial Class dlgChannelProperties
         'dtPubDate
         '
         Me.dtPubDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.dtPubDate.CustomFormat = "dddd ddMMMM yyyy - hh:mm:ss"
+        Me.dtPubDate.CustomFormat = "dddd ddMMMM yyyy - HH:mm:ss"
         Me.dtPubDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtPubDate.Location = New System.Drawing.Point(84, 261)
         Me.dtPubDate.Name = "dtPubDate"

@@ -37,7 +37,7 @@ Public Class dlgChannelProperties
         tbLink.Text = mChannel.Link
 
         ' pub date
-        dtPubDate.Value = mChannel.PubDate
+        If mChannel.PubDate >= dtPubDate.MinDate Then dtPubDate.Value = mChannel.PubDate
 
         ' image
         tbImageTitle.Text = mChannel.Image.Title
@@ -52,7 +52,9 @@ Public Class dlgChannelProperties
             If mChannel.Image.URL.Trim <> "" Then
                 ' The download blocks until it finishes. Any failure, including a Nothing URL or
                 ' data that is not an image, is swallowed and the designer's preview image stays.
-                pbImagePreview.Image = New Bitmap(New MemoryStream(New WebClient().DownloadData(mChannel.Image.URL)))
+                Using w As New WebClient
+                    pbImagePreview.Image = New Bitmap(New MemoryStream(w.DownloadData(mChannel.Image.URL)))
+                End Using
             End If
         Catch
         End Try

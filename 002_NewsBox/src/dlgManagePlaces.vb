@@ -46,6 +46,7 @@ Public Class dlgManagePlaces
     Private Sub butNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butNew.Click
         mySites.NewSite("(Untitled)")
         RefreshSites()
+        hasChanged = True
     End Sub
 
     Private Sub LoadForm(ByVal index As Integer)
@@ -195,14 +196,14 @@ Public Class dlgManagePlaces
 
     ''' <summary>
     ''' The site is removed before the list is rebuilt, so list indices stay aligned with
-    ''' mySites.Sites.
+    ''' mySites.Sites. The boxes are cleared once nothing is selected, so no other site takes them.
     ''' </summary>
     Private Sub butDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDelete.Click
         If lstPlaces.SelectedItems.Count > 0 Then
             If MessageBox.Show("Are you sure you want to remove this site?", "Delete Site", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
                 mySites.Sites.RemoveAt(lstPlaces.SelectedIndices(0))
-                ClearForm()
                 RefreshSites()
+                ClearForm()
                 hasChanged = True
             End If
         End If
@@ -364,11 +365,11 @@ Public Class dlgManagePlaces
 
     ''' <summary>
     ''' This strips the last segment. "/pub/feeds" gives "/pub", and "/pub" gives "", which has one
-    ''' slash and so goes to the root.
+    ''' slash and so goes to the root. "" or "pub" gives "" with no slash, which goes no higher.
     ''' </summary>
     Private Sub butFolderUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butFolderUp.Click
         Dim path As String
-        path = lbBrowsePath.Text.Substring(0, InStrRev(lbBrowsePath.Text, "/") - 1)
+        path = lbBrowsePath.Text.Substring(0, Math.Max(InStrRev(lbBrowsePath.Text, "/") - 1, 0))
         If path.Trim = "" Then
             If CountOcc(lbBrowsePath.Text, "/") = 1 Then
                 browserPath = "/"
@@ -424,12 +425,14 @@ Public Class dlgManagePlaces
     End Sub
 
     Private Sub butClone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butClone.Click
+        If lstPlaces.SelectedItems.Count = 0 Then Exit Sub
         Dim currentSite As dbSite = mySites.Sites(lstPlaces.SelectedIndices(0))
         If MessageBox.Show("Are you sure you want to clone this site?", "Clone Site", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
             Dim newSite As dbSite = CType(currentSite.Clone, dbSite)
             mySites.Sites.Add(newSite)
             MsgBox(newSite.RemoteName)
             RefreshSites()
+            hasChanged = True
         End If
     End Sub
 

@@ -358,7 +358,7 @@ Partial Class dlgNewFeed
         '
         Me.dtPubDate.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.dtPubDate.CustomFormat = "dddd ddMMMM yyyy - hh:mm:ss"
+        Me.dtPubDate.CustomFormat = "dddd ddMMMM yyyy - HH:mm:ss"
         Me.dtPubDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtPubDate.Location = New System.Drawing.Point(84, 255)
         Me.dtPubDate.Name = "dtPubDate"

@@ -4,6 +4,7 @@ Public Class dlgOptions
 
     Private Sub dlgOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         checkTipsOnStartup.Checked = GetMySetting("ShowTipsOnStartup", True)
+        hasChanged = False
     End Sub
 
     ''' <summary>

@@ -52,6 +52,7 @@ Public Class dlgPublish
         Dim dlg As New dlgManagePlaces
         If dlg.ShowDialog Then
         End If
+        dlg.Dispose()
     End Sub
 
     ''' <summary>

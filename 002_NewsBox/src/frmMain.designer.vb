@@ -1076,7 +1076,7 @@ Partial Class frmMain
         'dtPubDate
         '
         Me.dtPubDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.dtPubDate.CustomFormat = "dddd ddMMMM yyyy - hh:mm:ss"
+        Me.dtPubDate.CustomFormat = "dddd ddMMMM yyyy - HH:mm:ss"
         Me.dtPubDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtPubDate.Location = New System.Drawing.Point(86, 183)
         Me.dtPubDate.Name = "dtPubDate"

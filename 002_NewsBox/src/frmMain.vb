@@ -212,9 +212,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub butRealVal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butRealVal.Click
-        ' The "r" format gives the RFC 1123 form used for feed dates. DateTime prints the value as
-        ' it is, without converting it to UTC.
-        MessageBox.Show(dtPubDate.Value.ToString("r"), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        ' The "r" format gives the RFC 1123 form used for feed dates, in GMT as the feed gets it.
+        MessageBox.Show(dtPubDate.Value.ToUniversalTime.ToString("r"), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 
     Private Sub butProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butProperties.Click
@@ -227,6 +226,7 @@ Partial Public Class frmMain
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             HasChanged = True
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub menuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuExit.Click

@@ -90,10 +90,10 @@ Public Class rssFeed
             InitFeed()
             ' first check if the file exists, if not, create a new one
             If Not IO.File.Exists(filename) Then
-                MessageBox.Show("Unable to locate: " & filename & vbNewLine & _
+                If MessageBox.Show("Unable to locate: " & filename & vbNewLine & _
                                 "please fill out new details for this feed on the next " & _
                                 "screen...", "Load Feed", MessageBoxButtons.OKCancel, _
-                                MessageBoxIcon.Question)
+                                MessageBoxIcon.Question) = DialogResult.Cancel Then Exit Sub
 
                 mChannels.Clear()
                 newChannel = New dlgNewFeed
@@ -121,13 +121,15 @@ Public Class rssFeed
                     mFilename = filename
                     Exit Sub
                 End If
+                ' a new feed that was cancelled is not loaded from the missing file
+                Exit Sub
             End If
 
             doc.Load(filename)
             ' save the loc
             mFilename = filename
             ' set root & loader
-            parent = doc.ChildNodes(1)
+            parent = doc.DocumentElement
             For Each node In parent.ChildNodes
                 If node.Name <> "channel" Then Throw New XmlException("RSS : Invalid File")
                 newRss = New rssChannel
@@ -214,7 +216,8 @@ Public Class rssFeed
                     InjectTag(doc, rNode, "description", r.Description)
                     InjectTag(doc, rNode, "link", r.Link)
                     InjectGuid(doc, rNode, r.GUID)
-                    InjectTag(doc, rNode, "pubDate", r.PubDate.ToString("r"))
+                    InjectTag(doc, rNode, "pubDate", r.PubDate.ToUniversalTime.ToString("r"))
+                    InjectImage(doc, rNode, r.Image)
                     InjectElements(doc, rNode, r.UnhandledTags)
 
                     ' wind in the items
@@ -266,7 +269,7 @@ Public Class rssFeed
         InjectTag(doc, node, "description", item.Description)
         InjectTag(doc, node, "link", item.Link)
         InjectGuid(doc, node, item.GUID)
-        InjectTag(doc, node, "pubDate", item.PubDate.ToString("r"))
+        InjectTag(doc, node, "pubDate", item.PubDate.ToUniversalTime.ToString("r"))
         If item.Category <> "" Then
             Dim category As New rssTag With {.Name = "category", .InnerValue = item.Category, .Attributes = New List(Of rssAttribute)}
             If item.CategoryDomain <> "" Then category.Attributes.Add(New rssAttribute("domain", item.CategoryDomain))
@@ -275,6 +278,20 @@ Public Class rssFeed
         InjectElements(doc, node, item.UnhandledTags)
 
         ' bind the node
+        parent.AppendChild(node)
+    End Sub
+    ''' <summary>
+    ''' Writes back the channel's image, if it has one, with the parts it was read with.
+    ''' </summary>
+    Private Sub InjectImage(ByVal doc As XmlDocument, ByVal parent As XmlNode, ByVal image As rssImage)
+        If IsNothing(image.URL) Then Exit Sub
+        Dim node As XmlNode = doc.CreateElement("image")
+        InjectTag(doc, node, "url", image.URL)
+        If Not IsNothing(image.Title) Then InjectTag(doc, node, "title", image.Title)
+        If Not IsNothing(image.Link) Then InjectTag(doc, node, "link", image.Link)
+        If image.Width > 0 Then InjectTag(doc, node, "width", image.Width)
+        If image.Height > 0 Then InjectTag(doc, node, "height", image.Height)
+        If Not IsNothing(image.Description) Then InjectTag(doc, node, "description", image.Description)
         parent.AppendChild(node)
     End Sub
     Public Sub InjectTag(ByVal doc As XmlDocument, _
