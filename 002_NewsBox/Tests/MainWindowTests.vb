@@ -3,6 +3,19 @@ Imports System.IO
 Public Class MainWindowTests
     Inherits Harness
 
+    ''' <summary>
+    ''' The title Channel Properties shows for the selected channel.
+    ''' </summary>
+    Private Function PropertiesTitle() As String
+        Dim title As String = Nothing
+        Answer(Sub(f)
+                   title = Find(f, "tbTitle").Text
+                   f.Close()
+               End Sub)
+        m.butProperties.PerformClick()
+        Return title
+    End Function
+
     <Fact>
     Public Sub NewFeedHasOneChannelAndAnArticleCanBeAdded()
         Dim shown As String = Nothing
@@ -89,13 +102,7 @@ Public Class MainWindowTests
         m.cbFeed.SelectedIndex = 1
         Pump()
         Assert.Equal(0, m.dgItems.RowCount)
-        Dim title As String = Nothing
-        Answer(Sub(f)
-                   title = Find(f, "tbTitle").Text
-                   f.Close()
-               End Sub)
-        m.butProperties.PerformClick()
-        Assert.Equal("Two", title)
+        Assert.Equal("Two", PropertiesTitle())
         m.menuNewItem.PerformClick()
         m.butSave.PerformClick()
         Dim back As New rssFeed(file)
@@ -146,13 +153,7 @@ Public Class MainWindowTests
         Assert.Equal(1, m.dgItems.RowCount)
         Assert.Single(Feed().Channels(1).Items)
 
-        Dim title As String = Nothing
-        Answer(Sub(f)
-                   title = Find(f, "tbTitle").Text
-                   f.Close()
-               End Sub)
-        m.butProperties.PerformClick()
-        Assert.Equal("Sport", title)
+        Assert.Equal("Sport", PropertiesTitle())
     End Sub
 
     <Fact>
