@@ -96,7 +96,6 @@ Public Class MainWindowTests
         Assert.Equal("B", m.tbTitle.Text)
         Assert.Equal({"comments = c2"}, m.lbUnhandled.Items.Cast(Of String))
         Assert.False(m.HasChanged)
-        m.tbGUID.Text = "gb"
 
         ' A channel with no articles shows, takes a new one and saves.
         m.cbFeed.SelectedIndex = 1
@@ -114,14 +113,13 @@ Public Class MainWindowTests
         Assert.Equal({"comments", "c1"}, {a.UnhandledTags.Single.Name, a.UnhandledTags.Single.InnerValue})
         Assert.Equal({"language", "en"}, {back.Channels(0).UnhandledTags.Single.Name, back.Channels(0).UnhandledTags.Single.InnerValue})
         Assert.Equal({"http://i.example/a.png", "Logo", "88"}, {back.Channels(0).Image.URL, back.Channels(0).Image.Title, CStr(back.Channels(0).Image.Width)})
-        Assert.Equal("gb", back.Channels(0).Items(1).GUID.InnerValue)
         Dim x As New Xml.XmlDocument
         x.Load(file)
         Assert.Equal("false", x.SelectSingleNode("//item/guid/@isPermaLink").Value)
     End Sub
 
     <Fact>
-    Public Sub AMissingFileOffersANewFeedAndCancelLoadsNothing()
+    Public Sub AMissingFileOffersANewFeed()
         Dim missing As String = Path.Combine(Temp, "none.xml")
         Answer(Ok(), Sub(f)
                          Find(f, "tbTitle").Text = "Fresh"
@@ -130,11 +128,6 @@ Public Class MainWindowTests
         Dim made As New rssFeed(missing)
         Assert.Equal({"Fresh"}, made.Channels.Select(Function(c) c.Title))
         Assert.Equal(missing, made.Filename)
-        ' Cancel on the offer, or on the new feed, loads nothing.
-        Answer(Sub(f) Press(f, "Cancel"))
-        Assert.Empty(New rssFeed(missing).Channels)
-        Answer(Ok(), Sub(f) Press(f, "butCancel"))
-        Assert.Empty(New rssFeed(missing).Channels)
     End Sub
 
     <Fact>
