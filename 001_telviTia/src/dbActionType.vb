@@ -1,5 +1,5 @@
 ''' <summary>
-''' Tells each dbWord their status when they are found to be an incorrect spelling.
+''' Tells each DocWord its status when they are found to be an incorrect spelling.
 ''' </summary>
 Public Enum dbActionType
     ''' <summary>

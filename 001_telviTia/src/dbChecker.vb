@@ -83,15 +83,13 @@ Public Class dbChecker
     ''' Only a space or a line end ends a word. Other non-letters are dropped and the word
     ''' continues after them.
     ''' </summary>
-    Public Function StringToDictionary(istr As String) As List(Of DocWord)
+    Public Function StringToDictionary(str As String) As List(Of DocWord)
         Dim xlist As New List(Of DocWord)
         Dim mStart, mEnd, ix As Integer
-        Dim xword, str As String
+        Dim xword As String
         Dim lStarted As Boolean
-        Dim xTmp As DocWord
         Try
             xword = ""
-            str = istr
             For ix = 0 To str.Length - 1
                 If IsWordLetter(str(ix)) Then
                     If Not lStarted Then
@@ -105,8 +103,7 @@ Public Class dbChecker
                 Else
                     ' For example, "e.g. go" yields "eg" at 0, 3 long, and "go" at 5.
                     If (str(ix) = " " Or str(ix) = vbCr Or str(ix) = vbLf) And lStarted Then
-                        xTmp = New DocWord(xword, mStart) With {.Length = mEnd - mStart}
-                        xlist.Add(xTmp)
+                        xlist.Add(New DocWord(xword, mStart) With {.Length = mEnd - mStart})
                         lStarted = False
                         xword = ""
                     End If

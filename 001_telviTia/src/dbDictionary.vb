@@ -69,7 +69,7 @@ Public Class dbDictionary
     ''' <remarks>The check is not case sensitive.</remarks>
     Public Function Contains(str As String) As Boolean
         ' A null str throws here, outside the Try.
-        Dim ss As String = StripNoneAscii(str.ToLower)
+        Dim ss As String = TrimPunctuation(str.ToLower)
         Try
             ' Or evaluates both sides, so the user list is searched even when the built-in list
             ' already matched.
@@ -91,7 +91,7 @@ Public Class dbDictionary
         Try
             ' Like with a trailing * is a prefix match, so "colo" yields "colour" and "colourful".
             Dim mList As IEnumerable(Of String) = From word In mWords _
-                                                    Where word.ToLower Like StripNoneAscii(str) + "*"
+                                                    Where word.ToLower Like TrimPunctuation(str) + "*"
             For Each word As String In mList
                 lst.Add(word)
             Next

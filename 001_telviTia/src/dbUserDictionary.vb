@@ -10,13 +10,13 @@ Public Class dbUserDictionary
     Sub New()
         ' A missing file leaves the list empty. Load errors are not caught, so they propagate out
         ' of the constructor.
-        Dim bPath As String = App_Path() + "myWords.xml"
-        If File.Exists(bPath) Then
-            Dim bmp As New XmlDocument
-            bmp.Load(bPath)
+        Dim wordsFile As String = App_Path() + "myWords.xml"
+        If File.Exists(wordsFile) Then
+            Dim xmlFile As New XmlDocument
+            xmlFile.Load(wordsFile)
             ' Words are the children of the document's first node, matching the single words
             ' element that SaveThisDictionary writes.
-            For Each itm As XmlNode In bmp.FirstChild.ChildNodes
+            For Each itm As XmlNode In xmlFile.FirstChild.ChildNodes
                 mWords.Add(itm.InnerText.ToLower)
             Next
         End If
@@ -35,7 +35,7 @@ Public Class dbUserDictionary
     ''' <returns>true if word was found, false if word was not found</returns>
     ''' <remarks>The search word is converted to lower case.</remarks>
     Public Function Contains(str As String) As Boolean
-        Dim ss As String = StripNoneAscii(str.ToLower)
+        Dim ss As String = TrimPunctuation(str.ToLower)
         Try
             Return mWords.Contains(ss)
         Catch ex As Exception
@@ -53,7 +53,7 @@ Public Class dbUserDictionary
         Dim lst As New List(Of String)
         Try
             Dim mList As IEnumerable(Of String) = From word In mWords _
-                                                    Where word Like StripNoneAscii(str) + "*"
+                                                    Where word Like TrimPunctuation(str) + "*"
             For Each word As String In mList
                 lst.Add(word)
             Next
@@ -86,7 +86,7 @@ Public Class dbUserDictionary
     Sub SaveThisDictionary()
         ' This is the same path the constructor reads, so saved words are loaded by the next
         ' instance.
-        Dim xpath As String = App_Path() + "myWords.xml"
+        Dim wordsFile As String = App_Path() + "myWords.xml"
         Try
             'Save current dictionary to File (as xml to test later)
             Dim xmlFile As XmlDocument = New XmlDocument
@@ -99,7 +99,7 @@ Public Class dbUserDictionary
             xmlFile.AppendChild(xmlWords)
             ' Save overwrites any existing file. If it fails, the error is shown but the word
             ' stays in memory for this dictionary instance.
-            xmlFile.Save(xpath)
+            xmlFile.Save(wordsFile)
         Catch ex As Exception
             ex.ShowError(True)
         End Try

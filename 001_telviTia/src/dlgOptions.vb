@@ -97,9 +97,9 @@ Public Class dlgOptions
 
         ' Polling keeps Edit and Remove disabled while nothing is selected, so their handlers
         ' never see a SelectedIndex of -1.
-        Dim suc As Boolean = lbDict.Items.Count > 0 And lbDict.SelectedItems.Count > 0
-        butEdit.Enabled = suc
-        butRemove.Enabled = suc
+        Dim hasSelection As Boolean = lbDict.Items.Count > 0 And lbDict.SelectedItems.Count > 0
+        butEdit.Enabled = hasSelection
+        butRemove.Enabled = hasSelection
 
     End Sub
 End Class

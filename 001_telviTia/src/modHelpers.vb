@@ -37,7 +37,7 @@ Public Module modHelpers
 
     End Sub
 
-    Public Function StripNoneAscii(ByVal str As String) As String
+    Public Function TrimPunctuation(ByVal str As String) As String
 
         ' Trims only at the ends, so "(word)," becomes "word" while "don't" is unchanged.
         Return str.Trim(New Char() {".", ",", "(", ")", "[", "]", "!", Chr(34), "£", "$"})
@@ -50,7 +50,7 @@ Public Module modHelpers
 
             ' Whitespace also trims to empty, so " " and "," give False while "a" gives True.
             ' After an exception is shown, the function returns False.
-            Return StripNoneAscii(str).Trim.Length > 0
+            Return TrimPunctuation(str).Trim.Length > 0
 
         Catch ex As Exception
             ShowError(ex)
