@@ -31,11 +31,9 @@ Public Class dlgManagePlaces
     ''' one-to-one order.
     ''' </summary>
     Sub RefreshSites()
-        Dim r As DataGridViewRow
         lstPlaces.Items.Clear()
         Try
             For Each place As dbSite In mySites.Sites
-                r = New DataGridViewRow
                 lstPlaces.Items.Add(place.Name, place.Name, 0)
             Next
         Catch ex As Exception
@@ -66,7 +64,6 @@ Public Class dlgManagePlaces
         tbComments.Text = s.Comments
         tbFile.Text = s.FeedFile
         tbWebAddress.Text = s.WebLink
-        s = Nothing
     End Sub
 
     Private Sub ClearForm()
@@ -260,13 +257,12 @@ Public Class dlgManagePlaces
     Private Sub butTestConnection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butTestConnection.Click
         Try
             Dim client As New FTPclient(tbRemoteName.Text, mySites.Sites(CurrentRow).RemotePort)
-            Dim result As List(Of String)
 
             client.Username = tbUser.Text
             client.Password = tbPassword.Text
             ' An empty path is tested as "/". Success only means the directory listing came back
             ' without an exception.
-            result = client.ListDirectory(CStr(IIf(tbPath.Text = "", "/", tbPath.Text)))
+            client.ListDirectory(CStr(IIf(tbPath.Text = "", "/", tbPath.Text)))
             MessageBox.Show("Success!", "Test Connection", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("Failed! " & ex.Message, "Test Connection", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -61,8 +61,7 @@ Public Class dlgOpenXML
   Private Sub dlgOpenXML_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     tvSites.Nodes.Clear()
-    ' Index 1 is "Download if local file is missing."
-    ComboBox1.SelectedIndex = 1
+    ComboBox1.SelectedIndex = dbUpdateType.DownloadIfMissing
 
     For Each ftpSite As dbSite In mysites.Sites
       Dim t As New TreeNode(ftpSite.Name)

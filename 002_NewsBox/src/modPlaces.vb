@@ -7,8 +7,7 @@ Public Module modPlaces
 #Region "Base64 Encode Decode"
     Public Function dbStrEncode64(ByVal str As String) As String
         Dim encode() As Byte = UTF8Encoding.UTF8.GetBytes(str)
-        Dim encodedstring As String = Convert.ToBase64String(encode)
-        Return encodedstring
+        Return Convert.ToBase64String(encode)
     End Function
 
     ''' <summary>
@@ -16,8 +15,7 @@ Public Module modPlaces
     ''' </summary>
     Public Function dbStrDecode64(ByVal str As String) As String
         Dim decode() As Byte = Convert.FromBase64String(str)
-        Dim decodedstring As String = UTF8Encoding.UTF8.GetString(decode, 0, decode.Length)
-        Return decodedstring
+        Return UTF8Encoding.UTF8.GetString(decode, 0, decode.Length)
     End Function
 #End Region
 

@@ -92,7 +92,6 @@ Public Class rssItem
     End Property
 
     Public Sub New(ByVal iNode As Xml.XmlNode)
-        Dim n As rssItem = Me
         Dim t As rssTag
 
         For Each newNode As Xml.XmlNode In iNode.ChildNodes
@@ -100,23 +99,22 @@ Public Class rssItem
 
             Select Case (newNode.Name.ToUpper)
 
-                Case "TITLE" : n.Title = newNode.InnerText
-                Case "AUTHOR" : n.Author = newNode.InnerText
-                Case "LINK" : n.mLink = newNode.InnerText
-                Case "DESCRIPTION" : n.mDescription = newNode.InnerText
-                Case "PUBDATE" : n.mPubDate = Date.Parse(newNode.InnerText)
-                Case "GUID" : n.mGUID = New rssTag(newNode)
+                Case "TITLE" : Title = newNode.InnerText
+                Case "AUTHOR" : Author = newNode.InnerText
+                Case "LINK" : mLink = newNode.InnerText
+                Case "DESCRIPTION" : mDescription = newNode.InnerText
+                Case "PUBDATE" : mPubDate = Date.Parse(newNode.InnerText)
+                Case "GUID" : mGUID = New rssTag(newNode)
                 Case "CATEGORY"
-                    n.mCategory = newNode.InnerText
+                    mCategory = newNode.InnerText
                     If Not IsNothing(newNode.Attributes) And newNode.Attributes.Count > 0 Then
-                        n.mCategoryDomain = newNode.Attributes(0).Value
+                        mCategoryDomain = newNode.Attributes(0).Value
                     End If
                 Case Else
-                    If IsNothing(n.mUnhandledTags) Then n.mUnhandledTags = New List(Of rssTag)
-                    n.mUnhandledTags.Add(t)
+                    If IsNothing(mUnhandledTags) Then mUnhandledTags = New List(Of rssTag)
+                    mUnhandledTags.Add(t)
             End Select
         Next
-        n = Nothing
     End Sub
 
 End Class

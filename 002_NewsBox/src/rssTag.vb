@@ -35,22 +35,16 @@ Public Class rssTag
     End Sub
 
     Public Sub New(ByVal node As Xml.XmlNode)
-        Dim a As New rssTag
-        Dim t As Xml.XmlAttribute
-        Dim r As rssTag = Me
-
-        r.Name = node.Name
-        r.InnerValue = node.InnerText
-        r.mAttributes = New List(Of rssAttribute)
+        Name = node.Name
+        InnerValue = node.InnerText
+        mAttributes = New List(Of rssAttribute)
 
         If Not IsNothing(node.Attributes) Then
-            For Each nAttributes As Xml.XmlAttribute In node.Attributes
-                t = CType(nAttributes, Xml.XmlAttribute)
-                r.Attributes.Add(New rssAttribute(t.Name, t.Value))
+            For Each t As Xml.XmlAttribute In node.Attributes
+                Attributes.Add(New rssAttribute(t.Name, t.Value))
 
             Next
         End If
-        r = Nothing
 
     End Sub
 End Class
